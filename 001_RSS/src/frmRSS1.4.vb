@@ -1,0 +1,4 @@
+Partial Public Class frmRSS1
+
+    Inherits System.Windows.Forms.Form
+End Class
