@@ -2,7 +2,6 @@ Imports System.Runtime.InteropServices
 
 Imports System.ComponentModel
 Imports System.Drawing.Text
-Imports System.Windows.Forms.VisualStyles
 
 
 Public Class Button
