@@ -1,0 +1,33 @@
+''' <summary>
+''' What the forms share: the bar the program starts, the news viewer, the feed last asked for and
+''' the connection check.
+''' </summary>
+Module RSSModule
+    ''' <summary>The feed last asked for; NewsBar sets it and the news viewer reads it.</summary>
+    Public ViewDetails As String
+
+    ''' <summary>The news bar, the program's main form.</summary>
+    Public frm2 As New frmRSS1
+
+    Private viewer As frmRSS2
+    Private viewerFeed As String
+
+    ''' <summary>
+    ''' The news viewer of viewer mode. The viewer reads its feed when it loads, so a new one is
+    ''' made once another feed is chosen or the last one was closed.
+    ''' </summary>
+    Public ReadOnly Property frm() As frmRSS2
+        Get
+            If viewer Is Nothing OrElse viewer.IsDisposed OrElse viewerFeed <> ViewDetails Then
+                If viewer IsNot Nothing Then viewer.Dispose()
+                viewer = New frmRSS2
+                viewerFeed = ViewDetails
+            End If
+            Return viewer
+        End Get
+    End Property
+
+    Public Function InternetStatus() As Boolean
+        Return My.Computer.Network.IsAvailable
+    End Function
+End Module
