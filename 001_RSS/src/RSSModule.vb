@@ -1,3 +1,5 @@
+Imports System.Net.NetworkInformation
+
 ''' <summary>
 ''' What the forms share: the bar the program starts, the news viewer, the feed last asked for and
 ''' the connection check.
@@ -27,7 +29,16 @@ Module RSSModule
         End Get
     End Property
 
+    ''' <summary>
+    ''' True while a network interface other than loopback or a tunnel is up: the check that
+    ''' My.Computer.Network.IsAvailable makes on Windows, which under Mono always answers True.
+    ''' </summary>
     Public Function InternetStatus() As Boolean
-        Return My.Computer.Network.IsAvailable
+        For Each adapter As NetworkInterface In NetworkInterface.GetAllNetworkInterfaces()
+            If adapter.OperationalStatus = OperationalStatus.Up AndAlso _
+                adapter.NetworkInterfaceType <> NetworkInterfaceType.Loopback AndAlso _
+                adapter.NetworkInterfaceType <> NetworkInterfaceType.Tunnel Then Return True
+        Next
+        Return False
     End Function
 End Module
