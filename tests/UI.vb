@@ -9,12 +9,14 @@ Imports System.Threading
 ''' </summary>
 Module UI
     Private invoker As Control
+    Private uncaught As Exception
 
     ''' <summary>Runs action on the forms thread and waits for it; its exception is rethrown.</summary>
     Public Sub Run(ByVal action As Action)
         If invoker Is Nothing Then
             Dim ready As New ManualResetEvent(False)
             Dim thread As New Thread(Sub()
+                                         AddHandler Application.ThreadException, Sub(sender, e) uncaught = e.Exception
                                          invoker = New Control()
                                          invoker.CreateControl()
                                          ready.Set()
@@ -33,6 +35,7 @@ Module UI
                                failure = ex
                            End Try
                        End Sub)
+        If failure Is Nothing Then failure = Threading.Interlocked.Exchange(uncaught, Nothing)
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
 
