@@ -101,11 +101,12 @@ Partial Public Class frmRSS1
     End Sub
 
     ''' <summary>
-    ''' Closing this bar ends the whole application, including the companion window.
+    ''' Closing this bar ends the whole application, including the companion window. Application.Exit
+    ''' closes the bar again, and under Mono that would call it again without end.
     ''' </summary>
     Private Sub frmEgyRSS1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         On Error Resume Next
-        Application.Exit()
+        If e.CloseReason <> CloseReason.ApplicationExitCall Then Application.Exit()
     End Sub
 
     ''' <summary>
