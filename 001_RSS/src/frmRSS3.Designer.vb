@@ -39,9 +39,9 @@ Partial Class frmRSS3
         '
         'NameTextBox
         '
-        Me.NameTextBox.Location = New System.Drawing.Point(160, 13)
+        Me.NameTextBox.Location = New System.Drawing.Point(190, 13)
         Me.NameTextBox.Name = "NameTextBox"
-        Me.NameTextBox.Size = New System.Drawing.Size(420, 30)
+        Me.NameTextBox.Size = New System.Drawing.Size(390, 30)
         Me.NameTextBox.TabIndex = 1
         '
         'URLLabel
@@ -55,10 +55,10 @@ Partial Class frmRSS3
         '
         'URLTextBox
         '
-        Me.URLTextBox.Location = New System.Drawing.Point(160, 53)
+        Me.URLTextBox.Location = New System.Drawing.Point(190, 53)
         Me.URLTextBox.Name = "URLTextBox"
         Me.URLTextBox.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.URLTextBox.Size = New System.Drawing.Size(420, 30)
+        Me.URLTextBox.Size = New System.Drawing.Size(390, 30)
         Me.URLTextBox.TabIndex = 3
         '
         'ListBox1
