@@ -95,10 +95,8 @@ Public Class BarTests
         Using server As New FeedServer()
             Dim bar As frmRSS1 = StartBar(False)
             UI.Answering(Sub() bar.NewsBar(server.Feed("news.xml", "A", "B"), bar.Label1, "Name"))
-            Dim viewer As frmRSS2 = Nothing
+            Dim viewer As frmRSS2 = UI.Opened(Of frmRSS2)(Sub() UI.CallHidden(bar.Label1, "OnClick", EventArgs.Empty))
             UI.Run(Sub()
-                       UI.CallHidden(bar.Label1, "OnClick", EventArgs.Empty)
-                       viewer = Application.OpenForms.OfType(Of frmRSS2).Last()
                        Assert.False(bar.Visible)
                        Assert.Equal({"A", "B"}, Titles(viewer))
                        viewer.ListBox1.SelectedIndex = 1

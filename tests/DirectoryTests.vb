@@ -4,12 +4,7 @@ Imports RSS
 Public Class DirectoryTests
     Private Shared Function OpenDirectory() As frmRSS4
         Dim bar As frmRSS1 = BarTests.StartBar(False)
-        Dim form As frmRSS4 = Nothing
-        UI.Run(Sub()
-                   bar.CMS111.PerformClick()
-                   form = Application.OpenForms.OfType(Of frmRSS4).Last()
-               End Sub)
-        Return form
+        Return UI.Opened(Of frmRSS4)(Sub() bar.CMS111.PerformClick())
     End Function
 
     <Fact>

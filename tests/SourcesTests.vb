@@ -6,12 +6,7 @@ Public Class SourcesTests
     Private ReadOnly SourcesFile As String = Path.Combine(Application.StartupPath, "GalmeRexVipDS.xml")
 
     Private Shared Function OpenSources(ByVal bar As frmRSS1) As frmRSS3
-        Dim form As frmRSS3 = Nothing
-        UI.Run(Sub()
-                   bar.CMS14.PerformClick()
-                   form = Application.OpenForms.OfType(Of frmRSS3).Last()
-               End Sub)
-        Return form
+        Return UI.Opened(Of frmRSS3)(Sub() bar.CMS14.PerformClick())
     End Function
 
     Private Shared Function Add(ByVal form As frmRSS3, ByVal name As String, ByVal url As String) As List(Of String)

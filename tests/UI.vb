@@ -64,6 +64,16 @@ Module UI
         Return captions
     End Function
 
+    ''' <summary>Runs action on the forms thread and gives the form of type T it opened last.</summary>
+    Public Function Opened(Of T As Form)(ByVal action As Action) As T
+        Dim form As T = Nothing
+        Run(Sub()
+                action()
+                form = Application.OpenForms.OfType(Of T).Last()
+            End Sub)
+        Return form
+    End Function
+
     ''' <summary>Calls a member that is not public, as the program's own wiring does.</summary>
     Public Function CallHidden(ByVal target As Object, ByVal name As String, ParamArray args As Object()) As Object
         Dim flags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public
