@@ -114,7 +114,7 @@ Module Host
         End Try
     End Sub
 
-    ''' <summary>Runs action and gives the first line that a program it started writes to standard output.</summary>
+    ''' <summary>Runs action and gives what a program it started writes to standard output.</summary>
     Public Function Launched(ByVal action As Action) As String
         Dim file As String = IO.Path.GetTempFileName()
         Dim saved As Integer = dup(1)
