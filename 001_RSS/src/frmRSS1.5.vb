@@ -91,22 +91,26 @@ Partial Public Class frmRSS1
     ''' <summary>
     ''' Exit command. The Handles clause wires this to CMS12 despite the method name. The timer is
     ''' stopped and the tray icon disposed before exiting, so the icon does not linger in the
-    ''' notification area after the process ends.
+    ''' notification area after the process ends. End then ends the process: when the click comes
+    ''' inside the timer's DoEvents, Mono's DoEvents takes the quit message that Application.Exit
+    ''' posts, and the main loop would wait for ever.
     ''' </summary>
     Private Sub CMS10000_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CMS12.Click
         On Error Resume Next
         Timer.Stop()
         RSSNotifyIcon.Dispose()
         Application.Exit()
+        End
     End Sub
 
     ''' <summary>
     ''' Closing this bar ends the whole application, including the companion window. Application.Exit
-    ''' closes the bar again, and under Mono that would call it again without end.
+    ''' closes the bar again, and under Mono that would call it again without end. End ends the
+    ''' process, as in the exit command.
     ''' </summary>
     Private Sub frmEgyRSS1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         On Error Resume Next
-        If e.CloseReason <> CloseReason.ApplicationExitCall Then Application.Exit()
+        If e.CloseReason <> CloseReason.ApplicationExitCall Then Application.Exit() : End
     End Sub
 
     ''' <summary>
