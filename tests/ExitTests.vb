@@ -11,7 +11,7 @@ Public Class ExitTests
     Public Shared Sub Main(ByVal args As String())
         Dim bar As frmRSS1 = RSSModule.frm2
         Dim answerer As New Timer With {.Interval = 50, .Enabled = True}
-        AddHandler answerer.Tick, Sub() Application.OpenForms.Cast(Of Form).Where(Function(box) box.GetType().Name = "MessageBoxForm").ToList().ForEach(Sub(box) box.Close())
+        AddHandler answerer.Tick, Sub() UI.CloseMessageBoxes()
         Dim starter As New Timer With {.Interval = 100}
         AddHandler starter.Tick, Sub()
                                      starter.Stop()

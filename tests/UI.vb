@@ -46,14 +46,7 @@ Module UI
         Dim captions As New List(Of String)
         Run(Sub()
                 Dim closer As New System.Windows.Forms.Timer With {.Interval = 50}
-                AddHandler closer.Tick, Sub()
-                                            For Each box As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                                If box.GetType().Name = "MessageBoxForm" Then
-                                                    captions.Add(box.Text)
-                                                    box.Close()
-                                                End If
-                                            Next
-                                        End Sub
+                AddHandler closer.Tick, Sub() captions.AddRange(CloseMessageBoxes())
                 closer.Start()
                 Try
                     action()
@@ -61,6 +54,18 @@ Module UI
                     closer.Dispose()
                 End Try
             End Sub)
+        Return captions
+    End Function
+
+    ''' <summary>Closes each message box open on the calling thread; gives their captions.</summary>
+    Public Function CloseMessageBoxes() As List(Of String)
+        Dim captions As New List(Of String)
+        For Each box As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If box.GetType().Name = "MessageBoxForm" Then
+                captions.Add(box.Text)
+                box.Close()
+            End If
+        Next
         Return captions
     End Function
 
