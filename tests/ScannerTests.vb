@@ -8,10 +8,7 @@ Public Class ScannerTests
         UI.Run(Sub()
                    form = New frmScanner()
                    form.Show()
-                   If pictureFile IsNot Nothing Then
-                       form.GetType().GetField("PictureFile", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(form, pictureFile)
-                       form.PathTextbox.Text = pictureFile
-                   End If
+                   If pictureFile IsNot Nothing Then form.PathTextbox.Text = pictureFile
                End Sub)
         Return form
     End Function
@@ -51,16 +48,21 @@ Public Class ScannerTests
     End Sub
 
     <Fact>
-    Public Sub ScanWritesThePageToTheFileAndShowsIt()
+    Public Sub ScanWritesThePageToTheTypedFileAndShowsItReleasingTheLastPicture()
         Dim page As String = NewPage()
         Dim target As String = Path.GetTempFileName()
         Dim form As frmScanner = OpenScanner(target)
-        Assert.Empty(UI.Answering(Sub() form.ScannerButton.PerformClick()))
-        UI.Run(Sub()
-                   Assert.Equal(File.ReadAllBytes(page), File.ReadAllBytes(target))
-                   Assert.Equal(New Size(40, 30), form.PictureBox.Image.Size)
-                   form.Close()
-               End Sub)
+        Dim last As Image = Nothing
+        For scan As Integer = 1 To 2
+            Assert.Empty(UI.Answering(Sub() form.ScannerButton.PerformClick()))
+            UI.Run(Sub()
+                       Assert.Equal(File.ReadAllBytes(page), File.ReadAllBytes(target))
+                       Assert.Equal(New Size(40, 30), form.PictureBox.Image.Size)
+                       If last IsNot Nothing Then Assert.Throws(Of ArgumentException)(Function() last.Width)
+                       last = form.PictureBox.Image
+                   End Sub)
+        Next
+        UI.Run(Sub() form.Close())
     End Sub
 
     <Fact>
@@ -70,6 +72,25 @@ Public Class ScannerTests
         Dim form As frmScanner = OpenScanner(target)
         Assert.Equal({"المسح الضوئي"}, UI.Answering(Sub() form.ScannerButton.PerformClick()))
         Assert.False(File.Exists(target))
+        UI.Run(Sub() form.Close())
+    End Sub
+
+    ''' <summary>The program is a copy in a folder of its own, where TWAIN32d.DLL is missing.</summary>
+    <Fact>
+    Public Sub WithoutTheScannerLibraryTheScanSaysItFailed()
+        NewPage()
+        Dim folder As String = Path.GetTempFileName()
+        File.Delete(folder)
+        Directory.CreateDirectory(folder)
+        Dim program As String = Path.Combine(folder, "Scanner.exe")
+        File.Copy(GetType(frmScanner).Assembly.Location, program)
+        Dim form As Form = Nothing
+        UI.Run(Sub()
+                   form = CType(Activator.CreateInstance(Reflection.Assembly.LoadFile(program).GetType("Scanner.frmScanner")), Form)
+                   form.Show()
+                   form.Controls("PathTextbox").Text = Path.Combine(folder, "page.png")
+               End Sub)
+        Assert.Equal({"المسح الضوئي"}, UI.Answering(Sub() CType(form.Controls("ScannerButton"), Button).PerformClick()))
         UI.Run(Sub() form.Close())
     End Sub
 

@@ -36,8 +36,7 @@ Public Class frmScanner
         ' With On Error Resume Next, any failure here, such as a missing file for Kill, is skipped
         ' and the next line runs.
         On Error Resume Next
-        ' The scan writes to PictureFile, which only PathButton_Click sets, so text typed into the
-        ' box passes this check without changing the target file.
+        ' The scan writes to the path in the box, typed or set by PathButton_Click.
         If PathTextbox.Text.Length = 0 Then
             MessageBox.Show("من فضلك حدد مسار الصورة", _
                             "خفظ بأسم", _
@@ -48,10 +47,16 @@ Public Class frmScanner
             PathTextbox.Focus()
             Exit Sub
         End If
+        PictureFile = PathTextbox.Text
         ' This is the code that opens the scanner driver program.
         ' It can be ignored unless you need to change scanners.
         TWAIN_SelectImageSource(Me.Handle.ToInt32)
 
+        ' Releases the picture shown, and the file it keeps open, before the scan writes a file.
+        If PictureBox.Image IsNot Nothing Then PictureBox.Image.Dispose()
+        PictureBox.Image = Nothing
+        ' A call that fails is skipped, so Ret starts as a failure.
+        Ret = -1
         ' This is the code that actually scans the image. The resolution is set when you choose the scanner.
         Ret = TWAIN_AcquireToFilename(Me.Handle.ToInt32, PictureFile)
 
