@@ -20,9 +20,25 @@ Public Class DirectoryTests
     <Fact>
     Public Sub AStreamButtonOnlineOpensTheStreamInRealPlayerAndHidesTheDirectory()
         Dim form As frmRSS4 = OpenDirectory()
-        Assert.Equal("realplay.exe http://www.alsltanh.com/qran_live.htm", Host.Launched(Sub() UI.Run(Sub() form.ButtonXP31.PerformClick())))
+        Assert.Equal("realplay.exe http://www.alsltanh.com/qran_live.htm", Host.Launched(Sub() UI.Answering(Sub() form.ButtonXP31.PerformClick())))
         UI.Run(Sub()
                    Assert.False(form.Visible)
+                   form.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AStreamButtonWithNoPlayerSaysSoAndKeepsTheDirectory()
+        Dim form As frmRSS4 = OpenDirectory()
+        Dim path As String = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", "/usr/bin:/bin")
+        Try
+            Assert.Equal({"RealPlayer"}, UI.Answering(Sub() form.ButtonXP31.PerformClick()))
+        Finally
+            Environment.SetEnvironmentVariable("PATH", path)
+        End Try
+        UI.Run(Sub()
+                   Assert.True(form.Visible)
                    form.Close()
                End Sub)
     End Sub

@@ -310,15 +310,14 @@ Partial Public Class frmRSS4
         ' The stream is launched only when InternetStatus() returns True. Otherwise the click does
         ' nothing and the form stays visible.
         If InternetStatus() = True Then
-            ' The player path is fixed. Where realplay.exe is installed elsewhere, Start raises an
-            ' error that is silently skipped. The stream address becomes the player's whole
-            ' command line, so the player, not a browser, must understand its scheme and any
-            ' playlist format behind it.
-            System.Diagnostics.Process.Start("C:\Program Files\Real\RealPlayer\realplay.exe", "http://www.alsltanh.com/qran_live.htm")
-            ' Under On Error Resume Next, a Process.Start that fails falls through to this line.
-            ' The form is then hidden even when the player never started. Hide keeps the form
-            ' instance alive so it can be shown again, which Close would not.
-            Me.Hide()
+            ' The player is started by name, as iexplore is, so it is found wherever it was
+            ' installed. The stream address becomes the player's whole command line, so the
+            ' player, not a browser, must understand its scheme and any playlist format behind it.
+            System.Diagnostics.Process.Start("realplay.exe", "http://www.alsltanh.com/qran_live.htm")
+            ' Under On Error Resume Next, a Process.Start that fails falls through to this line
+            ' with Err set: the form then stays and says so. Hide keeps the form instance alive so
+            ' it can be shown again, which Close would not.
+            If Err.Number = 0 Then Me.Hide() Else MessageBox.Show("تعذر تشغيل RealPlayer", "RealPlayer", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.RtlReading)
         End If
     End Sub
 
@@ -345,14 +344,14 @@ Partial Public Class frmRSS4
     End Sub
 
     ''' <summary>
-    ''' Same pattern as ButtonXP31_Click: launched only when online, errors from a missing player
-    ''' swallowed, form hidden afterwards in either case.
+    ''' Same pattern as ButtonXP31_Click: launched only when online, form hidden once the player
+    ''' started, and a message instead when it could not start.
     ''' </summary>
     Private Sub ButtonXP71_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonXP71.Click
         On Error Resume Next
         If InternetStatus() = True Then
-            System.Diagnostics.Process.Start("C:\Program Files\Real\RealPlayer\realplay.exe", "http://live1.interoutemediaservices.com/?id=466e564a-1dd1-4296-8f7b-80beaa31eb33")
-            Me.Hide()
+            System.Diagnostics.Process.Start("realplay.exe", "http://live1.interoutemediaservices.com/?id=466e564a-1dd1-4296-8f7b-80beaa31eb33")
+            If Err.Number = 0 Then Me.Hide() Else MessageBox.Show("تعذر تشغيل RealPlayer", "RealPlayer", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.RtlReading)
 
         End If
     End Sub
@@ -360,8 +359,8 @@ Partial Public Class frmRSS4
     Private Sub ButtonXP67_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonXP67.Click
         On Error Resume Next
         If InternetStatus() = True Then
-            System.Diagnostics.Process.Start("C:\Program Files\Real\RealPlayer\realplay.exe", "http://www.manartv.com.lb/NewsSite/live.asx")
-            Me.Hide()
+            System.Diagnostics.Process.Start("realplay.exe", "http://www.manartv.com.lb/NewsSite/live.asx")
+            If Err.Number = 0 Then Me.Hide() Else MessageBox.Show("تعذر تشغيل RealPlayer", "RealPlayer", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.RtlReading)
 
         End If
     End Sub
@@ -369,8 +368,8 @@ Partial Public Class frmRSS4
     Private Sub ButtonXP76_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonXP76.Click
         On Error Resume Next
         If InternetStatus() = True Then
-            System.Diagnostics.Process.Start("C:\Program Files\Real\RealPlayer\realplay.exe", "http://easylink.playstream.com/winlive/Tv-ch2b.wvx")
-            Me.Hide()
+            System.Diagnostics.Process.Start("realplay.exe", "http://easylink.playstream.com/winlive/Tv-ch2b.wvx")
+            If Err.Number = 0 Then Me.Hide() Else MessageBox.Show("تعذر تشغيل RealPlayer", "RealPlayer", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.RtlReading)
 
         End If
     End Sub
@@ -378,16 +377,16 @@ Partial Public Class frmRSS4
     Private Sub ButtonXP15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonXP15.Click
         On Error Resume Next
         If InternetStatus() = True Then
-            System.Diagnostics.Process.Start("C:\Program Files\Real\RealPlayer\realplay.exe", "http://live.irib.ir/alalam.asx")
-            Me.Hide()
+            System.Diagnostics.Process.Start("realplay.exe", "http://live.irib.ir/alalam.asx")
+            If Err.Number = 0 Then Me.Hide() Else MessageBox.Show("تعذر تشغيل RealPlayer", "RealPlayer", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.RtlReading)
         End If
     End Sub
 
     Private Sub ButtonXP69_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonXP69.Click
         On Error Resume Next
         If InternetStatus() = True Then
-            System.Diagnostics.Process.Start("C:\Program Files\Real\RealPlayer\realplay.exe", "http://live.sis.gov.eg/ch1")
-            Me.Hide()
+            System.Diagnostics.Process.Start("realplay.exe", "http://live.sis.gov.eg/ch1")
+            If Err.Number = 0 Then Me.Hide() Else MessageBox.Show("تعذر تشغيل RealPlayer", "RealPlayer", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.RtlReading)
         End If
 
     End Sub
@@ -395,56 +394,56 @@ Partial Public Class frmRSS4
     Private Sub ButtonXP73_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonXP73.Click
         On Error Resume Next
         If InternetStatus() = True Then
-            System.Diagnostics.Process.Start("C:\Program Files\Real\RealPlayer\realplay.exe", "http://www.bbc.co.uk/arabic/meta/tx/nb/arabic_live_au_nb.asx")
-            Me.Hide()
+            System.Diagnostics.Process.Start("realplay.exe", "http://www.bbc.co.uk/arabic/meta/tx/nb/arabic_live_au_nb.asx")
+            If Err.Number = 0 Then Me.Hide() Else MessageBox.Show("تعذر تشغيل RealPlayer", "RealPlayer", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.RtlReading)
         End If
     End Sub
 
     Private Sub ButtonXP70_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonXP70.Click
         On Error Resume Next
         If InternetStatus() = True Then
-            System.Diagnostics.Process.Start("C:\Program Files\Real\RealPlayer\realplay.exe", "http://www.tv-radio.com/station/rmc_moyen_orient/rmc_moyen_orient-20k.asx")
-            Me.Hide()
+            System.Diagnostics.Process.Start("realplay.exe", "http://www.tv-radio.com/station/rmc_moyen_orient/rmc_moyen_orient-20k.asx")
+            If Err.Number = 0 Then Me.Hide() Else MessageBox.Show("تعذر تشغيل RealPlayer", "RealPlayer", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.RtlReading)
         End If
     End Sub
 
     Private Sub ButtonXP74_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonXP74.Click
         On Error Resume Next
         If InternetStatus() = True Then
-            System.Diagnostics.Process.Start("C:\Program Files\Real\RealPlayer\realplay.exe", "http://www.alaqsavoice.ps/cgi-bin/plist.asx?user=alaqsa&ext=file.asx")
-            Me.Hide()
+            System.Diagnostics.Process.Start("realplay.exe", "http://www.alaqsavoice.ps/cgi-bin/plist.asx?user=alaqsa&ext=file.asx")
+            If Err.Number = 0 Then Me.Hide() Else MessageBox.Show("تعذر تشغيل RealPlayer", "RealPlayer", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.RtlReading)
         End If
     End Sub
 
     Private Sub ButtonXP53_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonXP53.Click
         On Error Resume Next
         If InternetStatus() = True Then
-            System.Diagnostics.Process.Start("C:\Program Files\Real\RealPlayer\realplay.exe", "http://openquran.de:8000/")
-            Me.Hide()
+            System.Diagnostics.Process.Start("realplay.exe", "http://openquran.de:8000/")
+            If Err.Number = 0 Then Me.Hide() Else MessageBox.Show("تعذر تشغيل RealPlayer", "RealPlayer", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.RtlReading)
         End If
     End Sub
 
     Private Sub ButtonXP65_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonXP65.Click
         On Error Resume Next
         If InternetStatus() = True Then
-            System.Diagnostics.Process.Start("C:\Program Files\Real\RealPlayer\realplay.exe", "http://easylink.playstream.com/winlive/Quran_Karimb.wvx")
-            Me.Hide()
+            System.Diagnostics.Process.Start("realplay.exe", "http://easylink.playstream.com/winlive/Quran_Karimb.wvx")
+            If Err.Number = 0 Then Me.Hide() Else MessageBox.Show("تعذر تشغيل RealPlayer", "RealPlayer", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.RtlReading)
         End If
     End Sub
 
     Private Sub ButtonXP75_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonXP75.Click
         On Error Resume Next
         If InternetStatus() = True Then
-            System.Diagnostics.Process.Start("C:\Program Files\Real\RealPlayer\realplay.exe", "http://www.egyptradiotv.com/vbrick/vbs1http.asx")
-            Me.Hide()
+            System.Diagnostics.Process.Start("realplay.exe", "http://www.egyptradiotv.com/vbrick/vbs1http.asx")
+            If Err.Number = 0 Then Me.Hide() Else MessageBox.Show("تعذر تشغيل RealPlayer", "RealPlayer", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.RtlReading)
         End If
     End Sub
 
     Private Sub ButtonXP33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonXP33.Click
         On Error Resume Next
         If InternetStatus() = True Then
-            System.Diagnostics.Process.Start("C:\Program Files\Real\RealPlayer\realplay.exe", "http://live.sis.gov.eg/live")
-            Me.Hide()
+            System.Diagnostics.Process.Start("realplay.exe", "http://live.sis.gov.eg/live")
+            If Err.Number = 0 Then Me.Hide() Else MessageBox.Show("تعذر تشغيل RealPlayer", "RealPlayer", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.RtlReading)
         End If
     End Sub
 
@@ -453,8 +452,8 @@ Partial Public Class frmRSS4
         If InternetStatus() = True Then
             ' This points at a numeric host and port with an m3u playlist and query parameters.
             ' The whole string must stay one argument, so it must not gain spaces.
-            System.Diagnostics.Process.Start("C:\Program Files\Real\RealPlayer\realplay.exe", "http://213.42.235.12:85/broadwave.m3u?src=1&kbps=56")
-            Me.Hide()
+            System.Diagnostics.Process.Start("realplay.exe", "http://213.42.235.12:85/broadwave.m3u?src=1&kbps=56")
+            If Err.Number = 0 Then Me.Hide() Else MessageBox.Show("تعذر تشغيل RealPlayer", "RealPlayer", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.RtlReading)
         End If
     End Sub
 
@@ -464,16 +463,16 @@ Partial Public Class frmRSS4
             ' The mms scheme is opened by the player, which is why stream links go to realplay.exe
             ' instead of iexplore. Changing one of these to the browser would leave the scheme
             ' unhandled.
-            System.Diagnostics.Process.Start("C:\Program Files\Real\RealPlayer\realplay.exe", "mms://www.barakastreaming.com:8088/QuranRadio")
-            Me.Hide()
+            System.Diagnostics.Process.Start("realplay.exe", "mms://www.barakastreaming.com:8088/QuranRadio")
+            If Err.Number = 0 Then Me.Hide() Else MessageBox.Show("تعذر تشغيل RealPlayer", "RealPlayer", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.RtlReading)
         End If
     End Sub
 
     Private Sub ButtonXP50_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonXP50.Click
         On Error Resume Next
         If InternetStatus() = True Then
-            System.Diagnostics.Process.Start("C:\Program Files\Real\RealPlayer\realplay.exe", "http://www.alnas.tv/live.php")
-            Me.Hide()
+            System.Diagnostics.Process.Start("realplay.exe", "http://www.alnas.tv/live.php")
+            If Err.Number = 0 Then Me.Hide() Else MessageBox.Show("تعذر تشغيل RealPlayer", "RealPlayer", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.RtlReading)
         End If
     End Sub
 
@@ -481,8 +480,8 @@ Partial Public Class frmRSS4
         On Error Resume Next
         If InternetStatus() = True Then
             ' rtsp is likewise a streaming scheme passed straight through to the player.
-            System.Diagnostics.Process.Start("C:\Program Files\Real\RealPlayer\realplay.exe", "rtsp://us.nbn.nilehelpdesk.com/broadcast/iqraa/iqraa.smil")
-            Me.Hide()
+            System.Diagnostics.Process.Start("realplay.exe", "rtsp://us.nbn.nilehelpdesk.com/broadcast/iqraa/iqraa.smil")
+            If Err.Number = 0 Then Me.Hide() Else MessageBox.Show("تعذر تشغيل RealPlayer", "RealPlayer", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.RtlReading)
         End If
     End Sub
 
@@ -490,16 +489,16 @@ Partial Public Class frmRSS4
         On Error Resume Next
         If InternetStatus() = True Then
             ' pnm is passed to the player unchanged, the same way as the other stream schemes.
-            System.Diagnostics.Process.Start("C:\Program Files\Real\RealPlayer\realplay.exe", "pnm://194.170.242.137/encoder/quran")
-            Me.Hide()
+            System.Diagnostics.Process.Start("realplay.exe", "pnm://194.170.242.137/encoder/quran")
+            If Err.Number = 0 Then Me.Hide() Else MessageBox.Show("تعذر تشغيل RealPlayer", "RealPlayer", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.RtlReading)
         End If
     End Sub
 
     Private Sub ButtonXP77_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonXP77.Click
         On Error Resume Next
         If InternetStatus() = True Then
-            System.Diagnostics.Process.Start("C:\Program Files\Real\RealPlayer\realplay.exe", "http://www.zitounafm.net/zitounalive.php")
-            Me.Hide()
+            System.Diagnostics.Process.Start("realplay.exe", "http://www.zitounafm.net/zitounalive.php")
+            If Err.Number = 0 Then Me.Hide() Else MessageBox.Show("تعذر تشغيل RealPlayer", "RealPlayer", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.RtlReading)
         End If
     End Sub
 
@@ -507,10 +506,10 @@ Partial Public Class frmRSS4
         On Error Resume Next
 
         If InternetStatus() = True Then
-            ' The address is handed to the player exactly as written, with the same fixed player
-            ' path and the same hide-after-start behaviour as the other stream buttons.
-            System.Diagnostics.Process.Start("C:\Program Files\Real\RealPlayer\realplay.exe", "http://www.channelarab.tv/alresalah-channel.html")
-            Me.Hide()
+            ' The address is handed to the player exactly as written, with the same player and
+            ' the same hide-after-start behaviour as the other stream buttons.
+            System.Diagnostics.Process.Start("realplay.exe", "http://www.channelarab.tv/alresalah-channel.html")
+            If Err.Number = 0 Then Me.Hide() Else MessageBox.Show("تعذر تشغيل RealPlayer", "RealPlayer", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.RtlReading)
         End If
     End Sub
 
