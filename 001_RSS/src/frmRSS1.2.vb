@@ -8,7 +8,7 @@ Partial Public Class frmRSS1
     ''' Runs as a field initializer, before InitializeComponent, and creates the key under the
     ''' current user if it does not exist yet.
     ''' </summary>
-    Dim key As RegistryKey = Registry.CurrentUser.CreateSubKey("software \ RSS2010 \ NewsBar")
+    Dim key As RegistryKey = Registry.CurrentUser.CreateSubKey("software\RSS2010\NewsBar")
 
     Dim Startup As String = "Software\Microsoft\Windows\CurrentVersion\Run"
 

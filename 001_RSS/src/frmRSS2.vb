@@ -26,6 +26,8 @@ Partial Public Class frmRSS2
         ' With no resolver, loading does not fetch external DTDs or entities.
         rssDoc.XmlResolver = Nothing
         rssDoc.Load(rssStream)
+        ' Closing the response closes its stream too, and frees the connection.
+        resp.Close()
 
         ' Parse the Items in the RSS file
         nodes = rssDoc.SelectNodes(node)
