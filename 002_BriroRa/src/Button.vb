@@ -224,7 +224,9 @@ Public Class Button
                 g.DrawImage(bmp, PlaceItBack.Width \ 2 - bmp.Width \ 2, PlaceItBack.Height \ 2 - bmp.Height \ 2)
               ElseIf parentSizeMode = PictureBoxSizeMode.StretchImage Then
                 'Resizes the bmp to the size of the parents size
-                bmp = New Bitmap(bmp, Me.Parent.Size)
+                Dim copy As Bitmap = bmp
+                bmp = New Bitmap(copy, Me.Parent.Size)
+                copy.Dispose()
               End If
 
             Catch ex As Exception
@@ -236,6 +238,7 @@ Public Class Button
           If bmp IsNot Nothing AndAlso parentSizeMode <> PictureBoxSizeMode.CenterImage Then
             g.DrawImage(bmp, 0, 0)
           End If
+          If bmp IsNot Nothing Then bmp.Dispose()
 
 
         End If
@@ -346,6 +349,8 @@ Public Class Button
             pevent.Graphics.DrawString(Text, Font, TextBrush, rect, textStringFormat)
 
           End If
+          TextBrush.Dispose()
+          textStringFormat.Dispose()
 
           ' With no image the method ends here, so the base OnPaint never draws over the themed
           ' button.
@@ -484,11 +489,13 @@ Public Class Button
 
     ' The pressed look lasts only while the left button is held and the pointer is inside the
     ' button. Dragging outside shows Hot unless space is down.
-    If (ControlRegion.IsVisible(mevent.X, mevent.Y) AndAlso mevent.Button = MouseButtons.Left) Then
+    Dim region As Region = ControlRegion
+    If (region.IsVisible(mevent.X, mevent.Y) AndAlso mevent.Button = MouseButtons.Left) Then
       ButtonDrawState = e_ButtonState.Pressed
     ElseIf Not m_KeyDown Then
       ButtonDrawState = e_ButtonState.Hot
     End If
+    region.Dispose()
 
   End Sub
 
