@@ -61,10 +61,6 @@ Partial Public Class frmRSS4
     End Sub
 
 
-#Region " Buttons deisgner Events "
-
-#End Region
-
 #End Region
 
 

@@ -332,7 +332,6 @@ Partial Public Class frmRSS4
         System.Diagnostics.Process.Start("iexplore", "http://www.softwarepatch.com/windows/index.html")
     End Sub
 
-#Region "179-299"
     Private Sub ButtonXP79_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonXP79.Click
         On Error Resume Next
         System.Diagnostics.Process.Start("iexplore", "http://allyoucanupload.webshots.com/")
@@ -515,11 +514,9 @@ Partial Public Class frmRSS4
 
     Private Sub ButtonXP66_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonXP66.Click
         On Error Resume Next
-        ' Unlike its neighbours in this region, this handler opens the browser and skips the
+        ' Unlike the stream buttons before it, this handler opens the browser and skips the
         ' InternetStatus check, so it runs offline too and never hides the form.
         System.Diagnostics.Process.Start("iexplore", "http://www.3lweb.com/edu/index.php")
     End Sub
-
-#End Region
 
 End Class

@@ -3,7 +3,7 @@ Option Explicit On
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class frmRSS4
-#Region "Componenets"
+#Region "Components"
     Inherits System.Windows.Forms.Form
     ''' <summary>
     ''' Holds the non-control components the form owns, so Dispose can release them in one call.
