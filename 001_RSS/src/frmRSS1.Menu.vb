@@ -7,7 +7,7 @@ Partial Public Class frmRSS1
     ''' Error Resume Next, any error raised by NewsBar is swallowed, so a failing feed shows no
     ''' message.
     ''' </summary>
-    Private Sub CMS4008_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMS4008.Click
+    Private Sub CMS4008_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMS4008.Click
         On Error Resume Next
         ' The trailing # only adds an empty fragment, which is not sent in the HTTP request.
         NewsBar("http://www.alwatan.com.sa/news/RSS/RssSport.asp#", Label1, "الوطن السعودية")
@@ -33,17 +33,17 @@ Partial Public Class frmRSS1
         NewsBar("http://newsrss.bbc.co.uk/rss/arabic/sport/rss.xml", Label1, "بى بى سى")
     End Sub
 
-    Private Sub CMS7001_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMS41.Click
+    Private Sub CMS41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMS41.Click
         On Error Resume Next
         NewsBar("http://www.nilenews.tv/News/RSS/ScienceRSS.xml", Label1, "النيل")
     End Sub
 
-    Private Sub CMS7002_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMS42.Click
+    Private Sub CMS42_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMS42.Click
         On Error Resume Next
         NewsBar("http://arabic.cnn.com/rss/cnnarabic_scitech.rss", Label1, "سى ان ان")
     End Sub
 
-    Private Sub CMS7006_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMS43.Click
+    Private Sub CMS43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMS43.Click
         On Error Resume Next
         NewsBar("http://www.news-all.com/rss.php?catid=16", Label1, "أخبار الانترنت")
     End Sub
@@ -78,7 +78,7 @@ Partial Public Class frmRSS1
         NewsBar("http://scitech-ar.blogspot.com/feeds/posts/default?alt=rss", Label1, "العالم اليوم")
     End Sub
 
-    Private Sub CMS7007_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMS44.Click
+    Private Sub CMS44_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMS44.Click
         On Error Resume Next
         NewsBar("http://www.news-all.com/rss.php?catid=18", Label1, "أخبار العلوم و التكنولوجيا")
     End Sub

@@ -89,13 +89,12 @@ Partial Public Class frmRSS1
     End Sub
 
     ''' <summary>
-    ''' Exit command. The Handles clause wires this to CMS12 despite the method name. The timer is
-    ''' stopped and the tray icon disposed before exiting, so the icon does not linger in the
-    ''' notification area after the process ends. End then ends the process: when the click comes
-    ''' inside the timer's DoEvents, Mono's DoEvents takes the quit message that Application.Exit
-    ''' posts, and the main loop would wait for ever.
+    ''' Exit command. The timer is stopped and the tray icon disposed before exiting, so the icon
+    ''' does not linger in the notification area after the process ends. End then ends the process:
+    ''' when the click comes inside the timer's DoEvents, Mono's DoEvents takes the quit message that
+    ''' Application.Exit posts, and the main loop would wait for ever.
     ''' </summary>
-    Private Sub CMS10000_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CMS12.Click
+    Private Sub CMS12_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CMS12.Click
         On Error Resume Next
         Timer.Stop()
         RSSNotifyIcon.Dispose()
@@ -204,12 +203,12 @@ Partial Public Class frmRSS1
         NewsBar("http://www.islammemo.cc/rss.aspx#", Label1, "المفكرة الاسلامية")
     End Sub
 
-    Private Sub CMS1011_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMS1011.Click
+    Private Sub CMS1011_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMS1011.Click
         On Error Resume Next
         NewsBar("http://www.w-n-n.net/external.php?forumids=3", Label1, "الاخبار العالمية")
     End Sub
 
-    Private Sub CMS1012_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMS1012.Click
+    Private Sub CMS1012_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMS1012.Click
         On Error Resume Next
         NewsBar("http://www.alintiqad.com/bar/rss.php", Label1, "الانتقاد")
     End Sub
@@ -219,22 +218,17 @@ Partial Public Class frmRSS1
         NewsBar("http://www.afp.com/arabic/rss/stories.xml#", Label1, "وكالة الانباء الفرنسية")
     End Sub
 
-    ''' <summary>
-    ''' The Handles clause, not the method name, decides which menu item runs this. This method
-    ''' serves CMS1015, and CMS1012_Click below serves CMS1016. Several handlers further down are
-    ''' named after a neighbouring item in the same way.
-    ''' </summary>
-    Private Sub CMS1011_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMS1015.Click
+    Private Sub CMS1015_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMS1015.Click
         On Error Resume Next
         NewsBar("http://www.news-all.com/rss.php?catid=2", Label1, "أخبار سياسية عالمية")
     End Sub
 
-    Private Sub CMS1012_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMS1016.Click
+    Private Sub CMS1016_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMS1016.Click
         On Error Resume Next
         NewsBar("http://www.news-all.com/rss.php?catid=1", Label1, "أخبار سياسية عربية")
     End Sub
 
-    Private Sub CMS1008_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMS1007.Click
+    Private Sub CMS1007_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMS1007.Click
         On Error Resume Next
         NewsBar("http://www.wa3ad.org/rss.php#", Label1, "المنار")
     End Sub
@@ -284,41 +278,37 @@ Partial Public Class frmRSS1
         NewsBar("http://www.arabmag.blogspot.com/rss.xml#", Label1, "المجلة العربية")
     End Sub
 
-    ''' <summary>
-    ''' Handles CMS8002 although named CMS8003. The next four handlers are likewise named one number
-    ''' above the item they handle.
-    ''' </summary>
-    Private Sub CMS8003_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMS8002.Click
+    Private Sub CMS8002_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMS8002.Click
         On Error Resume Next
         NewsBar("http://www.news-all.com/rss.php?catid=30", Label1, "تقارير و مقالات")
     End Sub
 
-    Private Sub CMS8004_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMS8003.Click
+    Private Sub CMS8003_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMS8003.Click
         On Error Resume Next
         NewsBar("http://www.news-all.com/rss.php?catid=29", Label1, "أخبار طريفة")
     End Sub
 
-    Private Sub CMS8006_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMS8005.Click
+    Private Sub CMS8005_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMS8005.Click
         On Error Resume Next
         NewsBar("http://www.news-all.com/rss.php?catid=15", Label1, "أخبار الموضة")
     End Sub
 
-    Private Sub CMS8007_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMS8006.Click
+    Private Sub CMS8006_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMS8006.Click
         On Error Resume Next
         NewsBar("http://www.news-all.com/rss.php?catid=17", Label1, "أخبار الألعاب")
     End Sub
 
-    Private Sub CMS8008_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMS8007.Click
+    Private Sub CMS8007_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMS8007.Click
         On Error Resume Next
         NewsBar("http://www.news-all.com/rss.php?catid=22", Label1, "أخبار المرأة")
     End Sub
 
-    Private Sub CMS8011_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMS8010.Click
+    Private Sub CMS8010_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMS8010.Click
         On Error Resume Next
         NewsBar("http://www.news-all.com/rss.php?catid=7", Label1, "أخبار السياحة و السفر")
     End Sub
 
-    Private Sub CMS8011_Click1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMS8011.Click
+    Private Sub CMS8011_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMS8011.Click
         On Error Resume Next
         NewsBar("http://www.jeeran.com/blogs/feeds/100003/blogauthor3/0/rss/2.0/#", Label1, "استشارات قانونية")
     End Sub
@@ -408,22 +398,22 @@ Partial Public Class frmRSS1
         NewsBar("http://arabic.cnn.com/rss/cnnarabic_sport.rss", Label1, "سى ان ان")
     End Sub
 
-    Private Sub CMS4007_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMS4005.Click
+    Private Sub CMS4005_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMS4005.Click
         On Error Resume Next
         NewsBar("http://www.news-all.com/rss.php?catid=27", Label1, "أخبار الرياضة")
     End Sub
 
-    Private Sub CMS4008_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMS4006.Click
+    Private Sub CMS4006_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMS4006.Click
         On Error Resume Next
         NewsBar("http://www.aljarida.com/aljarida/RSS.aspx?id=39", Label1, " الجريدة الكويتية")
     End Sub
 
-    Private Sub CMS4006_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMS4004.Click
+    Private Sub CMS4004_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMS4004.Click
         On Error Resume Next
         NewsBar("http://boardreader.com/fp/mntd_alriad_l_al_bd_17166/www_sport4ever_net_qna_alriad_l_al_bd_121812.html?rss=lt&format=RSS2.0#", Label1, "منتدى الرياضة")
     End Sub
 
-    Private Sub CMS4007_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMS4007.Click
+    Private Sub CMS4007_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMS4007.Click
         On Error Resume Next
         NewsBar("http://www.annahar.com/rss/rsssports.xml", Label1, "النهار اللبنانية")
     End Sub

@@ -82,11 +82,11 @@ Partial Public Class frmRSS2
             WebBrowser1.Navigate(LinkLabel1.Text)
         End If
     End Sub
-    Private Sub BackButton_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BackButton.Click
+    Private Sub BackButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BackButton.Click
         On Error Resume Next
         WebBrowser1.GoBack()
     End Sub
-    Private Sub ForwardButton_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ForwardButton.Click
+    Private Sub ForwardButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ForwardButton.Click
         On Error Resume Next
         WebBrowser1.GoForward()
     End Sub
