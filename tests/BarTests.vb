@@ -1,6 +1,6 @@
 Imports RSS
 
-''' <summary>The news bar frmRSS1 (RSSModule.frm2) and its news viewer frmRSS2.</summary>
+''' <summary>The news bar frmRSS1 (RSSModule.Bar) and its news viewer frmRSS2.</summary>
 Public Class BarTests
     Private Const PleaseWait As String = "اخر الاخبار"
 
@@ -8,7 +8,7 @@ Public Class BarTests
     Friend Shared Function StartBar(ByVal viewerMode As Boolean) As frmRSS1
         Dim bar As frmRSS1 = Nothing
         UI.Run(Sub()
-                   bar = RSSModule.frm2
+                   bar = RSSModule.Bar
                    If Not bar.Created Then bar.Show()
                    If bar.CMS113.Checked <> viewerMode Then If viewerMode Then bar.CMS113.PerformClick() Else bar.CMS112.PerformClick()
                End Sub)
@@ -78,8 +78,8 @@ Public Class BarTests
                 UI.Answering(Sub() bar.NewsBar(server.Feed(feed, feed & " A", feed & " B"), bar.Label1, "Name"))
                 UI.Run(Sub()
                            Assert.False(bar.Visible)
-                           Assert.True(RSSModule.frm.Visible)
-                           Assert.Equal({feed & " A", feed & " B"}, Titles(RSSModule.frm))
+                           Assert.True(RSSModule.Viewer.Visible)
+                           Assert.Equal({feed & " A", feed & " B"}, Titles(RSSModule.Viewer))
                        End Sub)
             Next
             UI.Run(Sub()

@@ -9,7 +9,7 @@ Public Class ExitTests
     ''' inside the tick's DoEvents by the exit command, or by closing the bar when args(1) is False.
     ''' </summary>
     Public Shared Sub Main(ByVal args As String())
-        Dim bar As frmRSS1 = RSSModule.frm2
+        Dim bar As frmRSS1 = RSSModule.Bar
         Dim answerer As New Timer With {.Interval = 50, .Enabled = True}
         AddHandler answerer.Tick, Sub() UI.CloseMessageBoxes()
         Dim starter As New Timer With {.Interval = 100}

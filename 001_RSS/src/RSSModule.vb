@@ -9,23 +9,23 @@ Module RSSModule
     Public ViewDetails As String
 
     ''' <summary>The news bar, the program's main form.</summary>
-    Public frm2 As New frmRSS1
+    Public Bar As New frmRSS1
 
-    Private viewer As frmRSS2
+    Private lastViewer As frmRSS2
     Private viewerFeed As String
 
     ''' <summary>
     ''' The news viewer of viewer mode. The viewer reads its feed when it loads, so a new one is
     ''' made once another feed is chosen or the last one was closed.
     ''' </summary>
-    Public ReadOnly Property frm() As frmRSS2
+    Public ReadOnly Property Viewer() As frmRSS2
         Get
-            If viewer Is Nothing OrElse viewer.IsDisposed OrElse viewerFeed <> ViewDetails Then
-                If viewer IsNot Nothing Then viewer.Dispose()
-                viewer = New frmRSS2
+            If lastViewer Is Nothing OrElse lastViewer.IsDisposed OrElse viewerFeed <> ViewDetails Then
+                If lastViewer IsNot Nothing Then lastViewer.Dispose()
+                lastViewer = New frmRSS2
                 viewerFeed = ViewDetails
             End If
-            Return viewer
+            Return lastViewer
         End Get
     End Property
 

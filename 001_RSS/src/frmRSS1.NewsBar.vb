@@ -17,8 +17,8 @@ Partial Public Class frmRSS1
         On Error Resume Next
         Dim int1 As Integer, i As Long, varList As Object
         Dim Var1 As Object, Var2 As Object, Tmp As String = ""
-        ' Hides frm2's tray icon while this form takes over the display.
-        frm2.RSSNotifyIcon.Visible = False
+        ' Hides the bar's tray icon while this form takes over the display.
+        Bar.RSSNotifyIcon.Visible = False
         ' The label is cleared before the connection check. When offline, it stays blank rather
         ' than keeping the previous feed.
         Label1.Text = ""
@@ -66,7 +66,7 @@ Partial Public Class frmRSS1
             ' CMS112 checked means ticker mode. Load checks it by default.
             If CMS112.Checked = True Then
                 Show()
-                frm.Hide()
+                Viewer.Hide()
                 flag = True
                 ' Load starts the form minimized. It is restored here, only when the ticker is
                 ' actually shown.
@@ -77,7 +77,7 @@ Partial Public Class frmRSS1
                 Label1.Left = -Val(Label1.Width)
             Else
                 Me.Hide()
-                frm.Show()
+                Viewer.Show()
             End If
         Else
             ' Offline path: nothing is fetched, neither window is switched, and the timer stays

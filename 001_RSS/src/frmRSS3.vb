@@ -40,6 +40,6 @@ Partial Public Class frmRSS3
         If ListBox1.SelectedIndex < 0 Then Exit Sub
         Dim source As GalmeRexVipDS.TRSSDatabaseRow = Sources.TRSSDatabase(ListBox1.SelectedIndex)
         Close()
-        RSSModule.frm2.NewsBar(source.FIELD3, RSSModule.frm2.Label1, source.FIELD2)
+        RSSModule.Bar.NewsBar(source.FIELD3, RSSModule.Bar.Label1, source.FIELD2)
     End Sub
 End Class

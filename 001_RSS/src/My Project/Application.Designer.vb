@@ -1,5 +1,5 @@
 Namespace My
-    ' The application framework: the news bar RSSModule.frm2 is the main form.
+    ' The application framework: the news bar RSSModule.Bar is the main form.
     Partial Friend Class MyApplication
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
         Public Sub New()
@@ -12,7 +12,7 @@ Namespace My
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
         Protected Overrides Sub OnCreateMainForm()
-            Me.MainForm = RSSModule.frm2
+            Me.MainForm = RSSModule.Bar
         End Sub
     End Class
 End Namespace
