@@ -120,7 +120,7 @@ Partial Public Class frmRSS1
             ' from the left. For a 600 wide panel and a 300 wide label, it wraps at X 580 and
             ' restarts at -300.
             Label1.Left += 2
-            If Label1.Location.X >= Panel1.Width - 20 Then Label1.Left = -Val(Label1.Width)
+            If Label1.Location.X >= Panel1.Width - 20 Then Label1.Left = -Label1.Width
         End If
     End Sub
 

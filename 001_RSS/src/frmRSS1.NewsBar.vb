@@ -15,8 +15,8 @@ Partial Public Class frmRSS1
         ' Any failing statement is skipped and the method continues. A failed download or a bad
         ' item therefore never raises; the bar just shows whatever text was collected.
         On Error Resume Next
-        Dim int1 As Integer, i As Long, varList As Object
-        Dim Var1 As Object, Var2 As Object, Tmp As String = ""
+        Dim i As Long, items As Object
+        Dim feedDoc As Object, titles As Object, headlines As String = ""
         ' Hides the bar's tray icon while this form takes over the display.
         Bar.RSSNotifyIcon.Visible = False
         ' The label is cleared before the connection check. When offline, it stays blank rather
@@ -34,32 +34,32 @@ Partial Public Class frmRSS1
             ' The message box is modal, so the download below does not begin until the user closes
             ' it.
             MessageBox.Show("من فضلك انتظر قليلاً جارى تحميل البيانات" & vbCrLf & vbCrLf & vbCrLf & "لعرض تفاصيل الاخبار انقر على الشريط اثناء العرض", "اخر الاخبار", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button2, MessageBoxOptions.RtlReading)
-            Var1 = CreateObject("MSXML2.DOMDocument")
+            feedDoc = CreateObject("MSXML2.DOMDocument")
             ' With async off, Load blocks until the whole document has arrived. The item list read
             ' next is then complete, but the UI thread is frozen during the download.
-            Var1.async = False
+            feedDoc.async = False
             ' External DTDs and entities named by the feed are not fetched. Only the feed URL
             ' itself is requested.
-            Var1.resolveExternals = False
-            Var1.Load(URL)
+            feedDoc.resolveExternals = False
+            feedDoc.Load(URL)
             ' If the feed failed to load or is not RSS, this list comes back empty or Nothing.
-            ' Either way Tmp stays empty and only the name prefix is shown.
-            varList = Var1.getElementsByTagName("item")
-            If Not varList Is Nothing Then
+            ' Either way headlines stays empty and only the name prefix is shown.
+            items = feedDoc.getElementsByTagName("item")
+            If Not items Is Nothing Then
                 ' The list is zero-based, so length - 1 is the last item. An empty list runs no
                 ' iterations.
-                For i = 0 To varList.length - 1
-                    Var2 = varList(i).getElementsByTagName("title")
+                For i = 0 To items.length - 1
+                    titles = items(i).getElementsByTagName("title")
                     ' Each title is prepended, so headlines end up in reverse feed order with a
                     ' trailing separator. For items A, B, C this gives "C *** B *** A *** ". An
                     ' item with no title makes this statement fail; because errors are skipped,
                     ' that item is simply left out.
-                    Tmp = Var2(0).Text & " *** " & Tmp
-                    Var2 = varList.nextNode
+                    headlines = titles(0).Text & " *** " & headlines
+                    titles = items.nextNode
                 Next
             End If
             ' For example, Name "العربية" with two titles X, Y gives "العربية : Y *** X *** ".
-            RSSShow.Text = Name & " : " & Tmp.ToString
+            RSSShow.Text = Name & " : " & headlines
             ' Set only after the connection check passes, so it keeps the last feed that was
             ' actually requested.
             ViewDetails = URL
@@ -74,7 +74,7 @@ Partial Public Class frmRSS1
                 Timer.Start()
                 ' Places the label entirely to the left of the form, with its right edge at 0,
                 ' before the timer starts moving it.
-                Label1.Left = -Val(Label1.Width)
+                Label1.Left = -Label1.Width
             Else
                 Me.Hide()
                 Viewer.Show()
@@ -82,7 +82,7 @@ Partial Public Class frmRSS1
         Else
             ' Offline path: nothing is fetched, neither window is switched, and the timer stays
             ' stopped.
-            int1 = MessageBox.Show("الانترنت لاتعمل ", "الانترنت", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button2, _
+            MessageBox.Show("الانترنت لاتعمل ", "الانترنت", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button2, _
                 MessageBoxOptions.RtlReading)
         End If
 
@@ -124,7 +124,7 @@ Partial Public Class frmRSS1
         Left = My.Computer.Screen.Bounds.X
         Label1.Text = ""
         ' Label1 is empty at this point, so this uses whatever width the designer gave it.
-        Label1.Left = -Val(Label1.Width)
+        Label1.Left = -Label1.Width
         CMS112.Checked = True
         CMS113.Checked = False
         Me.WindowState = FormWindowState.Minimized
