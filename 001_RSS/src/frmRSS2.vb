@@ -41,15 +41,15 @@ Partial Public Class frmRSS2
         Dim nodes As XmlNodeList = GetXMLDoc("rss/channel/item")
 
         ' An item without a title or link element is still added, with that field left unset.
-        For Each channelNode As XmlNode In nodes
-            Dim channel As New RSSItem()
+        For Each itemNode As XmlNode In nodes
+            Dim item As New RSSItem()
 
-            With channel
-                .Title = channelNode.SelectSingleNode("title").InnerText
-                .Link = channelNode.SelectSingleNode("link").InnerText
+            With item
+                .Title = itemNode.SelectSingleNode("title").InnerText
+                .Link = itemNode.SelectSingleNode("link").InnerText
             End With
 
-            items.Add(channel)
+            items.Add(item)
         Next
 
         Return items
@@ -75,7 +75,7 @@ Partial Public Class frmRSS2
         If ListBox1.Items.Count > 0 Then
             ' The message box blocks until dismissed, so navigation starts only after OK.
             MessageBox.Show("من فضلك انتظر قليلاً جارى تحميل تفاصيل الخبر", "تفاصيل الخبر", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button2, MessageBoxOptions.RtlReading)
-            Dim itm As RSSItem = CType(feedItems(ListBox1.SelectedIndex), RSSItem)
+            Dim itm As RSSItem = feedItems(ListBox1.SelectedIndex)
             LinkLabel1.Text = itm.Link
             LinkLabel1.Links.Item(0).LinkData = itm.Link
             WebBrowser1.DocumentText = ""
