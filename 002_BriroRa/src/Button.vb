@@ -427,9 +427,9 @@ Public Class Button
 
     MyBase.OnKeyDown(kevent)
     If Not Enabled Then Exit Sub
-    ' 32 is the space key. m_KeyDown stops mouse enter, leave and move from replacing the
-    ' pressed look while space is held.
-    If kevent.KeyValue = 32 Then
+    ' m_KeyDown stops mouse enter, leave and move from replacing the pressed look while space is
+    ' held.
+    If kevent.KeyValue = Keys.Space Then
       m_KeyDown = True
       ButtonDrawState = e_ButtonState.Pressed
     End If
@@ -442,7 +442,7 @@ Public Class Button
 
     MyBase.OnKeyUp(kevent)
     If Not Enabled Then Exit Sub
-    If kevent.KeyValue = 32 Then
+    If kevent.KeyValue = Keys.Space Then
       m_KeyDown = False
       ButtonDrawState = e_ButtonState.Focused
     End If
