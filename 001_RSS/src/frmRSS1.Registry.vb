@@ -2,8 +2,6 @@ Imports Microsoft.Win32
 Partial Public Class frmRSS1
     Inherits System.Windows.Forms.Form
 
-    'Required by the Windows Form Designer
-
     ''' <summary>
     ''' Runs as a field initializer, before InitializeComponent, and creates the key under the
     ''' current user if it does not exist yet.
